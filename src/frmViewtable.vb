@@ -253,4 +253,15 @@ Partial Public Class frmViewtable
     ''' </summary>
     Private areasavecheck As Boolean
 
+    ''' <summary>
+    ''' Binds the grids to the tables of dset1, which the caller sets before Show, and of dset2.
+    ''' </summary>
+    Private Sub frmViewtable_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        dgv1_carlist.DataSource = dset1.Tables("carlist")
+        dgv2_erea.DataSource = dset1.Tables("顧客リスト")
+        dataGridView1.DataSource = dset1.Tables("GPS")
+        dataGridView2.DataSource = dset1.Tables("ExGPS")
+        DataGridView3.DataSource = dset2.Tables(0)
+    End Sub
+
 End Class
