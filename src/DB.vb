@@ -326,7 +326,7 @@ Public Class DB
         Else
             Dim exrow As DataRow = dataSet1.Tables("ExGPS").NewRow
             If dr.Length > 0 Then
-                exrow.Item("ex車輛番号") = dr(0).Item(0)
+                exrow.Item("ex車輛番号") = dr(0).Item(1)
                 syaryoubangou = dr(0).Item(1).ToString
                 tantou = dr(0).Item(3).ToString
                 kariban = "no"

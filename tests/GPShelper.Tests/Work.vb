@@ -39,7 +39,11 @@ Module Work
         Loop
     End Sub
 
+    ''' <summary>
+    ''' The values of one column in the rows of the grid's table. Mono's grid adds a pending row of its
+    ''' own when its tab is shown; that row and the grid's new row are left out.
+    ''' </summary>
     Function Column(ByVal grid As DataGridView, ByVal name As String) As String()
-        Return grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(name).Value.ToString()).ToArray()
+        Return grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) TypeOf r.DataBoundItem Is DataRowView AndAlso Not CType(r.DataBoundItem, DataRowView).IsNew).Select(Function(r) r.Cells(name).Value.ToString()).ToArray()
     End Function
 End Module
