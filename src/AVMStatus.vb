@@ -165,8 +165,8 @@ Class AVMStatus
                 avmoffsound(i) = sData.ToString
 
                 ' A flag string shorter than six characters, or a non-digit character, throws
-                ' here. The empty Catch then stops loading, and buttons not yet read keep their
-                ' earlier values.
+                ' here. The Catch then shows the error and stops loading, and buttons not yet read
+                ' keep their earlier values.
                 avmonloopdlg(i) = Integer.Parse(avmon_loop_event.Substring(avmon_loop_event.Length - i, 1))
                 avmoffloopdlg(i) = Integer.Parse(avmoff_loop_event.Substring(avmoff_loop_event.Length - i, 1))
 
@@ -179,7 +179,7 @@ Class AVMStatus
             Next
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, iniFile)
         End Try
 
     End Sub

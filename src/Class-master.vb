@@ -56,25 +56,27 @@ Class dbac
     Dim cmd As New OleDbCommand("SELECT * FROM " + tablename, cnn)
     ' データベース接続を開く
     cnn.Open()
-
-    ' Reader
-    Dim reader As OleDbDataReader = cmd.ExecuteReader()
-    Dim ret As New ArrayList
-    Dim i As Integer = 0
-    ' すべてのレコードを読み取る
-    While reader.Read = True
-      ' Each record becomes "key:cname:datetime". The time text usually holds colons itself, so
-      ' splitting it back needs a limit of three parts.
-      ret.Add(reader.Item("key").ToString + ":" + reader.Item("cname").ToString + ":" + reader.Item("datetime").ToString)
-      MessageBox.Show(ret(i).ToString)
-      i += 1
-    End While
-    ' With no rows the upper bound is -1, giving an empty array.
-    Dim a(ret.Count - 1) As String
-    Array.Copy(ret.ToArray, a, ret.Count)
-    ' データベース接続を閉じる
-    cnn.Close()
-    Return a
+    Try
+      ' Reader
+      Dim reader As OleDbDataReader = cmd.ExecuteReader()
+      Dim ret As New ArrayList
+      Dim i As Integer = 0
+      ' すべてのレコードを読み取る
+      While reader.Read = True
+        ' Each record becomes "key:cname:datetime". The time text usually holds colons itself, so
+        ' splitting it back needs a limit of three parts.
+        ret.Add(reader.Item("key").ToString + ":" + reader.Item("cname").ToString + ":" + reader.Item("datetime").ToString)
+        MessageBox.Show(ret(i).ToString)
+        i += 1
+      End While
+      ' With no rows the upper bound is -1, giving an empty array.
+      Dim a(ret.Count - 1) As String
+      Array.Copy(ret.ToArray, a, ret.Count)
+      Return a
+    Finally
+      ' データベース接続を閉じる
+      cnn.Close()
+    End Try
   End Function
 
   ''' <summary>
@@ -95,10 +97,13 @@ Class dbac
     cnn.Open()
 
     ' INSERT文を実行する
-    Dim r As Integer = cmd.ExecuteNonQuery
-
-    ' DBを閉じる
-    cnn.Close()
+    Dim r As Integer
+    Try
+      r = cmd.ExecuteNonQuery
+    Finally
+      ' DBを閉じる
+      cnn.Close()
+    End Try
     MessageBox.Show(r.ToString)
     Dim out As String = ""
     For Each b In gd

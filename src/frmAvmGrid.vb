@@ -13,6 +13,7 @@ Public Class frmAvmGrid
     Private w As Integer = 300
     Private x As Integer = 800
     Private y As Integer = 100
+    Private dx As Integer
     Private Structure RECT
         Public left As Integer
         Public top As Integer
@@ -36,15 +37,16 @@ Public Class frmAvmGrid
         If desk_width - 60 < x + 235 Then
             desk_width = desk_width - 65
         Else
-            ' The 180 offset pairs with the 180 that button2 subtracts when restoring.
             desk_width = x + 180
         End If
+        ' button2 subtracts this offset again when restoring.
+        dx = desk_width - x
         Me.SetBounds(desk_width, y, 120, 65)
         button2.Visible = True
     End Sub
 
     Private Sub button2_Click(sender As Object, e As EventArgs) Handles button2.Click
-        x = Location.X - 180 : y = Location.Y
+        x = Location.X - dx : y = Location.Y
         Me.SetBounds(x, y, w, h)
         button2.Visible = False
     End Sub
@@ -96,6 +98,8 @@ Public Class frmAvmGrid
         Dim h As Single = Screen.PrimaryScreen.Bounds.Height
         Dim w As Single = Screen.PrimaryScreen.Bounds.Width
         Dim img As Image = Clipboard.GetImage
+        ' Another program may have replaced the clipboard while the preview was open.
+        If img Is Nothing Then Return
         ' Picks whichever scale keeps the rotated image within 980 x 1100. Example: 1920x1080
         ' gives 0.57 < 0.91, so it scales by 1100/1920 and draws about 619 x 1100.
         If 1100 / w > 980 / h Then

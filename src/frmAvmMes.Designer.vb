@@ -55,7 +55,7 @@ Partial Class frmAvmMes
         Me.ClientSize = New System.Drawing.Size(370, 152)
         Me.Controls.Add(Me.label2)
         Me.Controls.Add(Me.label1)
-        Me.Name = "frmAvmMes"
+        MyBase.Name = "frmAvmMes"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "メッセージ"
         Me.ResumeLayout(False)

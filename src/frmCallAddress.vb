@@ -168,7 +168,7 @@ const JsToCs2 = chrome.webview.hostObjects.JsToCs2;chrome.webview.hostObjects.Js
 //window.addEventListener('load', initialize);//google.maps.event.addDomListener(window, 'load', initialize);
 function selone(){
   var ll=document.getElementById('ad2').value;
-  var ad=document.getElementById('ad2').text;
+  var ad=(document.getElementById('ad2').selectedOptions[0]||{}).text;
   if(ll==null){ll=""0"";ad=""0"";}
   //window.external.c_sharp_func2(ll, ad);
 const JsToCs2 = chrome.webview.hostObjects.JsToCs2;chrome.webview.hostObjects.JsToCs2.SerchAdd(ll, ad);

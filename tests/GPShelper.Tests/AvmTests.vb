@@ -52,7 +52,11 @@ Public Class AvmTests
         Assert.Equal("6番が離されました", st.getMessage(6, 0))
         Assert.Equal(0, st.getDlgFlag(6, 1))
         File.WriteAllLines("short.ini", {"[AVMSTATUS]", "avmonevent=111111", "timerevent=11"})
-        st = New AVMStatus("short.ini")
+        ' The load shows the error in a message box; the timer closes it.
+        Using closer As New Timer With {.Interval = 300, .Enabled = True}
+            AddHandler closer.Tick, Sub() Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Text = "short.ini")?.Close()
+            st = New AVMStatus("short.ini")
+        End Using
         Assert.Equal({1, 1, 1, 0}, {st.getDlgFlag(1, 1), st.getDlgFlagt(2), st.getDlgFlag(3, 1), st.getDlgFlag(4, 1)})
         Assert.Equal({"3番が押されました", "4"}, {st.getMessage(3, 1), st.getMessage(4, 1)})
     End Sub
