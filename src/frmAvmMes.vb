@@ -1,7 +1,5 @@
 Imports System.IO
-Imports System.IO.FileStream
 Imports System.Media
-Imports System.Windows.Forms.VisualStyles.VisualStyleElement
 
 Public Class frmAvmMes
 

@@ -1,6 +1,3 @@
-Imports System.Data.SqlClient
-Imports System.Math
-
 Partial Public Class frmViewtable
     Inherits System.Windows.Forms.Form
 

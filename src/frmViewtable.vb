@@ -1,7 +1,3 @@
-Imports GPShelper.cSub
-Imports System.Data.SqlClient
-Imports System.Text.Encoding
-
 Partial Public Class frmViewtable
     Inherits System.Windows.Forms.Form
 
