@@ -16,8 +16,8 @@ Partial Class frmAvmMes
 
     Friend WithEvents label1 As System.Windows.Forms.Label
     Friend WithEvents label2 As System.Windows.Forms.Label
-    Friend WithEvents name As String = "１０１号車"
-    Friend WithEvents status As String = "食事中です"
+    Friend carname As String = "１０１号車"
+    Friend status As String = "食事中です"
     Friend WithEvents timer1 As System.Windows.Forms.Timer
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
@@ -55,7 +55,7 @@ Partial Class frmAvmMes
         Me.ClientSize = New System.Drawing.Size(370, 152)
         Me.Controls.Add(Me.label2)
         Me.Controls.Add(Me.label1)
-        MyBase.Name = "frmAvmMes"
+        Me.Name = "frmAvmMes"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "メッセージ"
         Me.ResumeLayout(False)

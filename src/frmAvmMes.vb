@@ -17,7 +17,7 @@ Public Class frmAvmMes
     ''' Show. Status comes first, name second.
     ''' </summary>
     Public Sub msgtaxi(ByVal s As String, ByVal n As String, alarmf As Integer, timerf As Integer, soundf As String, loopf As Integer)
-        Me.name = n
+        Me.carname = n
         Me.status = s
         Me.alarmf = alarmf
         Me.timerf = timerf
@@ -27,7 +27,7 @@ Public Class frmAvmMes
 
     Private Sub frmAvmMes_Load(sender As Object, e As EventArgs) Handles Me.Load
 
-        Me.label1.Text = name
+        Me.label1.Text = carname
         Me.label2.Text = status
 
         If Me.timerf = 1 Then
@@ -85,16 +85,16 @@ Public Class frmAvmMes
     End Sub
 
     Private Sub frmAvmMes_Shown(sender As Object, e As EventArgs) Handles Me.Shown
-        label1.Text = name
+        label1.Text = carname
         label2.Text = status
     End Sub
 
     Public Property etname() As String
         Get
-            Return name
+            Return carname
         End Get
         Set(ByVal Value As String)
-            name = Value
+            carname = Value
         End Set
     End Property
     Public Property etstatus() As String

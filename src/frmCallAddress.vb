@@ -39,7 +39,7 @@ Public Class frmCallAddress
             My.Settings.Save()
         End Sub
     End Class
-    Friend WithEvents _add As String, _lat As String, _lng As String, _strAddress As String
+    Friend _add As String, _lat As String, _lng As String, _strAddress As String
     Property address() As String
         Set(ByVal Value As String)
             _add = Value

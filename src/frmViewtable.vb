@@ -190,8 +190,8 @@ Partial Public Class frmViewtable
     ''' </summary>
     Public setteiflg As Integer
 
-    Friend WithEvents _lat As String 'dbの緯度
-    Friend WithEvents _lng As String 'dbの経度
+    Friend _lat As String 'dbの緯度
+    Friend _lng As String 'dbの経度
 
     Friend WithEvents components As System.ComponentModel.IContainer
     Friend WithEvents dataGridView1 As System.Windows.Forms.DataGridView
