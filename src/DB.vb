@@ -24,7 +24,7 @@ Public Class DB
     Private SIM As DataColumn
     Private 担当者 As DataColumn
     Private memo As DataColumn
-    Private dataColumn1 As DataColumn
+    Private 縮尺car As DataColumn
     Private 拠点リスト As DataTable
     Private 顧客名 As DataColumn
     Private 住所１ As DataColumn
@@ -214,7 +214,7 @@ Public Class DB
         ' Quotes are doubled so a quote in the number cannot break the filter. Because 取得日 is a
         ' Date column, the descending sort puts the latest fix first.
         Dim dr() As DataRow = dataSet1.Tables("GPS").Select("車輛番号='" & Replace(carno, "'", "''") & "'", "取得日 desc")
-        If dr IsNot Nothing AndAlso dr.Length <> 0 AndAlso dr.Length > 0 Then
+        If dr.Length > 0 Then
             result = dr(0)
         Else
             result = Nothing
@@ -299,17 +299,13 @@ Public Class DB
         Dim syaryoubangou As String = "000"
         Dim tantou As String = ""
         Dim kariban As String = ""
-        Dim seqid As String = 0
+        Dim seqid As String = "0"
         Dim dr() As DataRow = dataSet1.Tables("carlist").Select("SIM='" & Replace(gpsdt(1), "'", "''") & "'")
 
         If dr.Length > 0 AndAlso gpsdt(2) <> "" AndAlso gpsdt(3) <> "" Then
             seqid = dr(0).Item(0).ToString
             syaryoubangou = dr(0).Item(1).ToString
             tantou = dr(0).Item(3).ToString
-            Dim co As Integer
-            For co = 0 To dr.Length - 1
-            Next
-
 
             Dim row As DataRow = dataSet1.Tables("GPS").NewRow
             row.Item("車輛番号") = dr(0).Item(1)
@@ -374,7 +370,7 @@ Public Class DB
         Me.SIM = New System.Data.DataColumn
         Me.担当者 = New System.Data.DataColumn
         Me.memo = New System.Data.DataColumn
-        Me.dataColumn1 = New System.Data.DataColumn
+        Me.縮尺car = New System.Data.DataColumn
         Me.拠点リスト = New System.Data.DataTable
         Me.顧客名 = New System.Data.DataColumn
         Me.住所１ = New System.Data.DataColumn
@@ -449,7 +445,7 @@ Public Class DB
         '
         'carlist
         '
-        Me.carlist.Columns.AddRange(New System.Data.DataColumn() {Me.seqcar, Me.番号, Me.SIM, Me.担当者, Me.memo, Me.dataColumn1})
+        Me.carlist.Columns.AddRange(New System.Data.DataColumn() {Me.seqcar, Me.番号, Me.SIM, Me.担当者, Me.memo, Me.縮尺car})
         Me.carlist.Constraints.AddRange(New System.Data.Constraint() {New System.Data.UniqueConstraint("Constraint1", New String() {"車輛番号"}, True)})
         Me.carlist.PrimaryKey = New System.Data.DataColumn() {Me.番号}
         Me.carlist.TableName = "carlist"
@@ -483,9 +479,9 @@ Public Class DB
         '
         Me.memo.ColumnName = "memo"
         '
-        'dataColumn1
+        '縮尺car
         '
-        Me.dataColumn1.ColumnName = "縮尺"
+        Me.縮尺car.ColumnName = "縮尺"
         '
         '拠点リスト
         '
