@@ -33,7 +33,7 @@ Class AVMStatus
             loadIniFile()
         End If
 
-        For i As Integer = 0 To 9999
+        For i As Integer = 0 To MAX_CAR_COUNT - 1
             ' &H3F sets all six button bits, so every button starts out released.
             LastValue(i) = &H3F
             LastKeyNo(i) = 0
@@ -73,9 +73,7 @@ Class AVMStatus
 
     End Function
     Function getDlgFlagt(ByVal btnId As Integer) As Integer
-        Dim ret As Integer
-        ret = timerdlg(btnId)
-        Return ret
+        Return timerdlg(btnId)
     End Function
     Private Function getKeyNo(ByVal src As Integer) As Integer
         Dim ret As Integer
@@ -118,30 +116,29 @@ Class AVMStatus
         Return ret
     End Function
     Public Sub loadIniFile()
-        Dim iReturn As UInt32
         Dim sData As New System.Text.StringBuilder(256)
 
         Try
 
             ' sData is reused by every call, so each value is copied with ToString before the next
             ' read. Values longer than the 256-character buffer are cut short.
-            iReturn = IniFileHandler.GetPrivateProfileString("AVMSTATUS", "avmonevent", "000000", sData, Convert.ToUInt32(sData.Capacity), ".\" + iniFile)
+            IniFileHandler.GetPrivateProfileString("AVMSTATUS", "avmonevent", "000000", sData, Convert.ToUInt32(sData.Capacity), ".\" + iniFile)
             Dim avmon_event As String = sData.ToString
-            iReturn = IniFileHandler.GetPrivateProfileString("AVMSTATUS", "avmoffevent", "000000", sData, Convert.ToUInt32(sData.Capacity), ".\" + iniFile)
+            IniFileHandler.GetPrivateProfileString("AVMSTATUS", "avmoffevent", "000000", sData, Convert.ToUInt32(sData.Capacity), ".\" + iniFile)
             Dim avmoff_event As String = sData.ToString
 
-            iReturn = IniFileHandler.GetPrivateProfileString("AVMSTATUS", "alarmevent", "000000", sData, Convert.ToUInt32(sData.Capacity), ".\" + iniFile)
+            IniFileHandler.GetPrivateProfileString("AVMSTATUS", "alarmevent", "000000", sData, Convert.ToUInt32(sData.Capacity), ".\" + iniFile)
             Dim alarm_event As String = sData.ToString
-            iReturn = IniFileHandler.GetPrivateProfileString("AVMSTATUS", "timerevent", "000000", sData, Convert.ToUInt32(sData.Capacity), ".\" + iniFile)
+            IniFileHandler.GetPrivateProfileString("AVMSTATUS", "timerevent", "000000", sData, Convert.ToUInt32(sData.Capacity), ".\" + iniFile)
             Dim timer_event As String = sData.ToString
-            iReturn = IniFileHandler.GetPrivateProfileString("AVMSTATUS", "avmsoundloop", "000000", sData, Convert.ToUInt32(sData.Capacity), ".\" + iniFile)
+            IniFileHandler.GetPrivateProfileString("AVMSTATUS", "avmsoundloop", "000000", sData, Convert.ToUInt32(sData.Capacity), ".\" + iniFile)
             Dim avmon_loop_event As String = sData.ToString
-            iReturn = IniFileHandler.GetPrivateProfileString("AVMSTATUS", "avmoffsoundloop", "000000", sData, Convert.ToUInt32(sData.Capacity), ".\" + iniFile)
+            IniFileHandler.GetPrivateProfileString("AVMSTATUS", "avmoffsoundloop", "000000", sData, Convert.ToUInt32(sData.Capacity), ".\" + iniFile)
             Dim avmoff_loop_event As String = sData.ToString
 
-            iReturn = IniFileHandler.GetPrivateProfileString("AVMSTATUS", "alarmevent", "000000", sData, Convert.ToUInt32(sData.Capacity), ".\" + iniFile)
+            IniFileHandler.GetPrivateProfileString("AVMSTATUS", "alarmevent", "000000", sData, Convert.ToUInt32(sData.Capacity), ".\" + iniFile)
             Dim alert_on_event As String = sData.ToString
-            iReturn = IniFileHandler.GetPrivateProfileString("AVMSTATUS", "alarmoffevent", "000000", sData, Convert.ToUInt32(sData.Capacity), ".\" + iniFile)
+            IniFileHandler.GetPrivateProfileString("AVMSTATUS", "alarmoffevent", "000000", sData, Convert.ToUInt32(sData.Capacity), ".\" + iniFile)
             Dim alert_off_event As String = sData.ToString
 
 
@@ -149,19 +146,19 @@ Class AVMStatus
             ' "000101", buttons 1 and 3 are 1 and the rest are 0.
             For i = 1 To MAX_COUNT
                 Dim keyname As String = "avmonmsg" + i.ToString
-                iReturn = IniFileHandler.GetPrivateProfileString("AVMSTATUS", keyname, i.ToString + "番が押されました", sData, Convert.ToUInt32(sData.Capacity), ".\" + iniFile)
+                IniFileHandler.GetPrivateProfileString("AVMSTATUS", keyname, i.ToString + "番が押されました", sData, Convert.ToUInt32(sData.Capacity), ".\" + iniFile)
                 avmonmsg(i) = sData.ToString
 
                 keyname = "avmoffmsg" + i.ToString
-                iReturn = IniFileHandler.GetPrivateProfileString("AVMSTATUS", keyname, i.ToString + "番が離されました", sData, Convert.ToUInt32(sData.Capacity), ".\" + iniFile)
+                IniFileHandler.GetPrivateProfileString("AVMSTATUS", keyname, i.ToString + "番が離されました", sData, Convert.ToUInt32(sData.Capacity), ".\" + iniFile)
                 avmoffmsg(i) = sData.ToString
 
                 keyname = "avmsoundon" + i.ToString
-                iReturn = IniFileHandler.GetPrivateProfileString("AVMSTATUS", keyname, "", sData, Convert.ToUInt32(sData.Capacity), ".\" + iniFile)
+                IniFileHandler.GetPrivateProfileString("AVMSTATUS", keyname, "", sData, Convert.ToUInt32(sData.Capacity), ".\" + iniFile)
                 avmonsound(i) = sData.ToString
 
                 keyname = "avmsoundoff" + i.ToString
-                iReturn = IniFileHandler.GetPrivateProfileString("AVMSTATUS", keyname, "", sData, Convert.ToUInt32(sData.Capacity), ".\" + iniFile)
+                IniFileHandler.GetPrivateProfileString("AVMSTATUS", keyname, "", sData, Convert.ToUInt32(sData.Capacity), ".\" + iniFile)
                 avmoffsound(i) = sData.ToString
 
                 ' A flag string shorter than six characters, or a non-digit character, throws

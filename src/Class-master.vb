@@ -29,7 +29,7 @@ Public Class MyProcess
       If p.Id() <> ncurId Then
         ''取得できたプロセスを最前面に表示する
         ''（最小化や別のデスクトップにある時は無理っぽい）
-        ShowWindow(p.MainWindowHandle, 1) 'SW_NORMAL
+        ShowWindow(p.MainWindowHandle, SW_NORMAL)
         SetForegroundWindow(p.MainWindowHandle)
         ' Only the first other copy found is brought to the front.
         Return True

@@ -218,12 +218,11 @@ const JsToCs2 = chrome.webview.hostObjects.JsToCs2;chrome.webview.hostObjects.Js
     ''' </summary>
     Private Function getinistr(ByVal key As String, ByVal section As String) As String
         Dim sb As New StringBuilder(256)
-        Dim rc As Integer
         If System.IO.File.Exists("map.ini") Then
             If section = "" Then
-                rc = IniFileHandler.GetPrivateProfileString("SETTING", key, "0", sb, Convert.ToUInt32(sb.Capacity), ".\map.ini")
+                IniFileHandler.GetPrivateProfileString("SETTING", key, "0", sb, Convert.ToUInt32(sb.Capacity), ".\map.ini")
             Else
-                rc = IniFileHandler.GetPrivateProfileString(section, key, "0", sb, Convert.ToUInt32(sb.Capacity), ".\map.ini")
+                IniFileHandler.GetPrivateProfileString(section, key, "0", sb, Convert.ToUInt32(sb.Capacity), ".\map.ini")
             End If
         Else
             sb.Append("0")
