@@ -2,7 +2,7 @@ Partial Public Class frmViewtable
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Starts at 0 for every new instance of the form.
+    ''' The constructor sets it to 1 for every new instance of the form.
     ''' </summary>
     Private firstFlg As Integer
     ''' <summary>
