@@ -15,11 +15,12 @@ Public Class IniFileHandler
             Dim insection As Boolean = False
             For Each line As String In File.ReadAllLines(fileName)
                 Dim s As String = line.Trim()
+                Dim eq As Integer = s.IndexOf("=")
                 If s.StartsWith("[") AndAlso s.EndsWith("]") Then
                     insection = String.Compare(s.Substring(1, s.Length - 2).Trim(), section, True) = 0
-                ElseIf insection AndAlso s.IndexOf("=") > 0 Then
-                    If String.Compare(s.Substring(0, s.IndexOf("=")).Trim(), key, True) = 0 Then
-                        value = s.Substring(s.IndexOf("=") + 1).Trim()
+                ElseIf insection AndAlso eq > 0 Then
+                    If String.Compare(s.Substring(0, eq).Trim(), key, True) = 0 Then
+                        value = s.Substring(eq + 1).Trim()
                         Exit For
                     End If
                 End If
